@@ -1,7 +1,3 @@
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class BiasPanelTests
 
     Private Shared Function AllLabels(ByVal panel As BiasPanel) As Label()

@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Linq
-Imports System.Windows.Forms
-Imports Xunit
-
 ' Mono's Windows Forms is not safe to drive from two threads at once.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
